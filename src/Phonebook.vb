@@ -433,6 +433,11 @@ Public Class Phonebook
     ''' drag is set, keeping the grab offset mouseD between form and cursor, and MouseUp clears
     ''' drag.
     ''' </summary>
+    Private Sub BorderPanel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        drag = True
+        mouseD = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub BorderPanel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BorderPanel.MouseMove
         If (drag) Then
             Dim p As Point = Me.PointToScreen(New Point(e.X, e.Y))
