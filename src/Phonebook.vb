@@ -651,7 +651,7 @@ Public Class Phonebook
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            PBRemove.Enabled = txtFirstName.Text <> "" And txtLastName.Text <> "" And txtCellPhone.Text
+            PBRemove.Enabled = txtFirstName.Text <> "" And txtLastName.Text <> "" And txtCellPhone.Text <> ""
             ' Edit needs a contact loaded from the list and all three fields filled.
             PBEdit.Enabled = txtFirstName.Text <> "" And txtLastName.Text <> "" And txtCellPhone.Text <> "" And Label3.Text = "1"
         Catch ex As Exception
