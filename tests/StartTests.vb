@@ -36,4 +36,16 @@ Public Class StartTests
         Dim command = Registry.ClassesRoot.OpenSubKey("Crystal Phonebook\Shell\Open\Command").GetValue("")
         Assert.EndsWith("Crystal Phonebook.exe ""%1""", CStr(command))
     End Sub
+
+    <Fact>
+    Public Sub CreateFileAssociation_AddsTheDot_AndAnswersFalseWhenAWriteFails()
+        Try
+            Assert.True(modRegistry.CreateFileAssociation("cpbtest", "CrystalTest.Doc", "Test", "prog"))
+            Assert.Equal("CrystalTest.Doc", Registry.ClassesRoot.OpenSubKey(".cpbtest").GetValue(""))
+            Assert.False(modRegistry.CreateFileAssociation(".cpbtest", New String("x"c, 300), "Test", "prog"))
+        Finally
+            Registry.ClassesRoot.DeleteSubKeyTree(".cpbtest", False)
+            Registry.ClassesRoot.DeleteSubKeyTree("CrystalTest.Doc", False)
+        End Try
+    End Sub
 End Class
