@@ -35,22 +35,21 @@ Public MustInherit Class PhonebookTest
     End Function
 
     ''' <summary>Writes Setting.dat, themes.dat and the contacts, then shows the form.</summary>
-    Protected Function Start(theme As String, ParamArray contacts As PersonalData()) As Phonebook
+    Protected Sub Start(theme As String, ParamArray contacts As PersonalData())
         Directory.CreateDirectory(Path.Combine(Root, "Crystal Phonebook"))
         File.WriteAllText(SettingsFolder & "Setting.dat", Folder)
         File.WriteAllText(SettingsFolder & "themes.dat", theme)
         For Each pd As PersonalData In contacts
             ProjectSerializer.Serialize(Folder & pd.FirstName & ".cpb", pd)
         Next
-        Return Show()
-    End Function
+        Show()
+    End Sub
 
-    Protected Function Show() As Phonebook
+    Protected Sub Show()
         Form = New Phonebook()
         Form.Show()
         Application.DoEvents()
-        Return Form
-    End Function
+    End Sub
 
     Protected Function Listed() As String()
         Return Form.Phonelist.Items.Cast(Of String).ToArray()
