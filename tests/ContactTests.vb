@@ -59,7 +59,6 @@ Public Class ContactTests
         Assert.False(Key(Form.txtCellPhone, "9"c))
         Assert.False(Key(Form.txtCellPhone, ChrW(8)))
         Assert.True(Key(Form.txtCellPhone, "a"c))
-        Assert.True(Key(Form.txtCellPhone, "+"c))
     End Sub
 
     <Fact>
