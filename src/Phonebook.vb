@@ -10,11 +10,11 @@ Public Class Phonebook
     ''' </summary>
     Private MFN As String = "\Crystal Phonebook\"
     ''' <summary>
-    ''' Setting.dat and themes.dat sit at fixed paths beside the program. Load creates that folder
-    ''' before reading them.
+    ''' Setting.dat and themes.dat sit in the user's own application data folder, which a user
+    ''' without administrator rights can write. Load creates that folder before reading them.
     ''' </summary>
-    Private stf As String = "C:\Program Files\Crystal Phonebook\Setting.dat"
-    Private LBImage As String = "C:\Program Files\Crystal Phonebook\themes.dat"
+    Private stf As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Crystal Phonebook\Setting.dat"
+    Private LBImage As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Crystal Phonebook\themes.dat"
 
     Public Sub New()
         InitializeComponent()
@@ -224,7 +224,7 @@ Public Class Phonebook
         If Label3.Text = "1" Then
             ' Names are taken out of lstFiles before the delete and put back from the rebuilt disk
             ' listing. This drops the deleted name from search results.
-            For Each strFile As String In Phonelist.Items
+            For Each strFile As String In lstFiles.ToArray()
                 lstFiles.Remove(strFile)
             Next
             ' A failed delete is ignored, and the list is still rebuilt from whatever files
@@ -232,9 +232,9 @@ Public Class Phonebook
             Try
                 My.Computer.FileSystem.DeleteFile(txtSaveAddress.Text & Me.Phonelist.SelectedItem & ".cpb")
                 Phonelist.Items.Remove(Phonelist.SelectedItem)
-                Phonelist.Items.Clear()
             Catch ex As Exception
             End Try
+            Phonelist.Items.Clear()
             GETPN()
             For Each strFile As String In Phonelist.Items
                 lstFiles.Add(strFile)
@@ -296,7 +296,7 @@ Public Class Phonebook
     End Sub
     ''' <summary>
     ''' Loads the clicked contact and sets Label3 to "1". A file that fails to load leaves the
-    ''' previous field values in place, but the flag is still set.
+    ''' previous field values in place and sets the flag to "0".
     ''' </summary>
     Private Sub Phonelist_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Phonelist.MouseClick
         txtFirstName.ReadOnly = True
@@ -309,10 +309,11 @@ Public Class Phonebook
             txtFirstName.Text = pd.FirstName
             txtLastName.Text = pd.LastName
             txtCellPhone.Text = pd.CellPhone
+            Label3.Text = "1"
         Catch ex As Exception
+            Label3.Text = "0"
         End Try
         Call TBbackColorDisable()
-        Label3.Text = "1"
     End Sub
     ''' <summary>
     ''' Runs both for clicks and for selection changes made in code. Search is one such case.
@@ -326,9 +327,10 @@ Public Class Phonebook
             txtLastName.Text = pd.LastName
             txtCellPhone.Text = pd.CellPhone
             Call TBbackColorDisable()
+            Label3.Text = "1"
         Catch ex As Exception
+            Label3.Text = "0"
         End Try
-        Label3.Text = "1"
     End Sub
     ''' <summary>
     ''' Exceptions are not caught here, so callers must handle unreadable or missing files.
@@ -354,7 +356,7 @@ Public Class Phonebook
         modRegistry.CreateFileAssociation(".cpb", "Crystal Phonebook", _
         "Crystal Phonebook", "C:\Program Files\Crystal Phonebook\Crystal Phonebook.exe")
         TBbackColorDisable()
-        System.IO.Directory.CreateDirectory("C:\Program Files\Crystal Phonebook\")
+        System.IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Crystal Phonebook\")
         ' Both files share one Try. If Setting.dat is missing, themes.dat is not read either, and
         ' Label2 keeps its designer value "2".
         Try

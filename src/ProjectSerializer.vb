@@ -8,7 +8,7 @@ Module ProjectSerializer
 
     Public Sub Serialize(ByVal strPath As String, ByVal myProps As PersonalData)
 
-        Dim fsMarvoloGunt As New FileStream(strPath, FileMode.OpenOrCreate)
+        Dim fsMarvoloGunt As New FileStream(strPath, FileMode.Create)
         Dim seGrindelwald As New BinaryFormatter
 
         Try
@@ -36,13 +36,14 @@ Module ProjectSerializer
         Try
 
             Dim ProjectDeserialize As New BinaryFormatter
+            ProjectDeserialize.Binder = New PersonalDataBinder
             myProjectProperties = ProjectDeserialize.Deserialize(fsPhinRavenclaw)
             Return myProjectProperties
 
         Catch ex As System.Runtime.Serialization.SerializationException
 
             MessageBox.Show(ex.StackTrace, ex.Message, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return myProjectProperties
+            Throw
 
         Finally
 
@@ -51,5 +52,18 @@ Module ProjectSerializer
         End Try
 
     End Function
+
+    ''' <summary>
+    ''' A contact file may hold a PersonalData and nothing else, so a file from elsewhere cannot make
+    ''' the formatter build an object of any other type.
+    ''' </summary>
+    Private Class PersonalDataBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            If typeName = GetType(PersonalData).FullName Then Return GetType(PersonalData)
+            Throw New System.Runtime.Serialization.SerializationException(typeName & " is not a contact.")
+        End Function
+    End Class
 
 End Module

@@ -1,4 +1,6 @@
 Imports System.IO
+Imports System.Runtime.Serialization
+Imports System.Runtime.Serialization.Formatters.Binary
 
 Public Class ContactTests
     Inherits PhonebookTest
@@ -25,6 +27,29 @@ Public Class ContactTests
         ProjectSerializer.Serialize(Path.Combine(Root, "Ann.cpb"), Contact("Ann", "Lee", "5512"))
         Form.OpenFromPath(Path.Combine(Root, "Ann.cpb"))
         Assert.Equal({"Ann", "Lee", "5512"}, {Form.txtFirstName.Text, Form.txtLastName.Text, Form.txtCellPhone.Text})
+    End Sub
+
+    ''' <summary>A serializable type other than a contact, which notes when a formatter builds one.</summary>
+    <Serializable>
+    Public Class Note
+        Public Shared Built As Boolean
+
+        <OnDeserialized>
+        Private Sub Done(context As StreamingContext)
+            Built = True
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub OpenFromPath_BuildsNoObjectButAContact()
+        Start("1")
+        Dim other = Path.Combine(Root, "Note.cpb")
+        Using stream = File.Create(other)
+            Call New BinaryFormatter().Serialize(stream, New Note())
+        End Using
+        Answer("OK")
+        Record.Exception(Sub() Form.OpenFromPath(other))
+        Assert.False(Note.Built)
     End Sub
 
     <Fact>
@@ -101,14 +126,20 @@ Public Class ContactTests
 
     <Fact>
     Public Sub Remove_DeletesTheFileAndDropsTheNameFromListAndSearch()
-        Start("1", Contact("Ann", "Lee", "5512"), Contact("Bob", "Day", "77"))
+        Start("1", Contact("Ann", "Lee", "5512"), Contact("Bob", "Day", "77"), Contact("Cy", "Ray", "4"))
         View("Ann")
         Press(Form.PBRemove)
         Assert.False(File.Exists(Folder & "Ann.cpb"))
-        Assert.Equal({"Bob"}, Listed())
+        Assert.Equal({"Bob", "Cy"}, Listed())
         Assert.Equal("", Form.txtFirstName.Text)
         Form.TBSearch.Text = "a"
         Assert.Empty(Listed())
+        ' Removing while a search hides some names leaves each of them listed once.
+        Form.TBSearch.Text = "b"
+        View("Bob")
+        Press(Form.PBRemove)
+        Form.TBSearch.Text = ""
+        Assert.Equal({"Cy"}, Listed())
     End Sub
 
     <Fact>

@@ -11,17 +11,22 @@ Imports System.Reflection
 Public MustInherit Class PhonebookTest
     Implements IDisposable
 
-    Protected Const SettingsFolder As String = "C:/Program Files/Crystal Phonebook/"
     Protected ReadOnly Root As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Protected Form As Phonebook
     Protected Shown As New List(Of String)
 
     Public Sub New()
-        Directory.CreateDirectory(SettingsFolder)
-        File.Delete(SettingsFolder & "Setting.dat")
-        File.Delete(SettingsFolder & "themes.dat")
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.GetFullPath("config"))
+        If Directory.Exists(SettingsFolder) Then Directory.Delete(SettingsFolder, True)
         Directory.CreateDirectory(Root)
     End Sub
+
+    ''' <summary>The user's settings folder, which New points below the tests' working folder.</summary>
+    Protected Shared ReadOnly Property SettingsFolder As String
+        Get
+            Return Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/Crystal Phonebook/"
+        End Get
+    End Property
 
     ''' <summary>The contact folder as the program writes it: picked folder + "\Crystal Phonebook\".</summary>
     Protected ReadOnly Property Folder As String
@@ -37,6 +42,7 @@ Public MustInherit Class PhonebookTest
     ''' <summary>Writes Setting.dat, themes.dat and the contacts, then shows the form.</summary>
     Protected Sub Start(theme As String, ParamArray contacts As PersonalData())
         Directory.CreateDirectory(Path.Combine(Root, "Crystal Phonebook"))
+        Directory.CreateDirectory(SettingsFolder)
         File.WriteAllText(SettingsFolder & "Setting.dat", Folder)
         File.WriteAllText(SettingsFolder & "themes.dat", theme)
         For Each pd As PersonalData In contacts
