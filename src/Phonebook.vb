@@ -364,8 +364,8 @@ Public Class Phonebook
             Label2.Text = My.Computer.FileSystem.ReadAllText(LBImage)
         Catch ex As Exception
         End Try
-        ' Each argument is opened as a contact file. One that cannot be read is skipped without a
-        ' message.
+        ' Each argument is opened as a contact file. One that cannot be read is skipped, after the
+        ' serializer's message if it is not a contact's data.
         For Each strOpenPath As String In My.Application.CommandLineArgs
             Try
                 OpenFromPath(strOpenPath)
