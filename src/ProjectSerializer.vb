@@ -8,12 +8,12 @@ Module ProjectSerializer
 
     Public Sub Serialize(ByVal strPath As String, ByVal myProps As PersonalData)
 
-        Dim fsMarvoloGunt As New FileStream(strPath, FileMode.Create)
-        Dim seGrindelwald As New BinaryFormatter
+        Dim fsContact As New FileStream(strPath, FileMode.Create)
+        Dim ProjectSerialize As New BinaryFormatter
 
         Try
 
-            seGrindelwald.Serialize(fsMarvoloGunt, myProps)
+            ProjectSerialize.Serialize(fsContact, myProps)
 
         Catch ex As System.Runtime.Serialization.SerializationException
 
@@ -21,7 +21,7 @@ Module ProjectSerializer
 
         Finally
 
-            fsMarvoloGunt.Close()
+            fsContact.Close()
 
         End Try
 
@@ -30,15 +30,13 @@ Module ProjectSerializer
 
     Public Function Deserialize(ByVal strPath As String) As PersonalData
 
-        Dim fsPhinRavenclaw As New FileStream(strPath, FileMode.Open)
-        Dim myProjectProperties As New PersonalData
+        Dim fsContact As New FileStream(strPath, FileMode.Open)
 
         Try
 
             Dim ProjectDeserialize As New BinaryFormatter
             ProjectDeserialize.Binder = New PersonalDataBinder
-            myProjectProperties = ProjectDeserialize.Deserialize(fsPhinRavenclaw)
-            Return myProjectProperties
+            Return ProjectDeserialize.Deserialize(fsContact)
 
         Catch ex As System.Runtime.Serialization.SerializationException
 
@@ -47,7 +45,7 @@ Module ProjectSerializer
 
         Finally
 
-            fsPhinRavenclaw.Close()
+            fsContact.Close()
 
         End Try
 
