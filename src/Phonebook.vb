@@ -14,7 +14,7 @@ Public Class Phonebook
     ''' without administrator rights can write. Load creates that folder before reading them.
     ''' </summary>
     Private stf As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Crystal Phonebook\Setting.dat"
-    Private LBImage As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Crystal Phonebook\themes.dat"
+    Private themesFile As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Crystal Phonebook\themes.dat"
 
     Public Sub New()
         InitializeComponent()
@@ -142,7 +142,7 @@ Public Class Phonebook
         Dim foundAt As Integer = -1
         foundAt = Phonelist.FindString(TBSearch.Text)
         If foundAt > -1 Then
-            Phonelist.SelectedIndex = foundAt.ToString()
+            Phonelist.SelectedIndex = foundAt
         Else
             MsgBox("Contact Not Found", MsgBoxStyle.Information)
         End If
@@ -164,7 +164,7 @@ Public Class Phonebook
         PBOK.SizeMode = PictureBoxSizeMode.StretchImage
         Try
             Dim a As StreamWriter
-            a = New StreamWriter(LBImage)
+            a = New StreamWriter(themesFile)
             a.Write(Label2.Text)
             a.Close()
         Catch ex As Exception
@@ -284,13 +284,13 @@ Public Class Phonebook
         Call TBbackColorDisable()
     End Sub
     ''' <summary>
-    ''' Only the digits 0 to 9 and Backspace (ChrW(8)) get through to the box. Every other key is
+    ''' Only the digits 0 to 9 and Backspace get through to the box. Every other key is
     ''' swallowed.
     ''' </summary>
     Private Sub txtCellPhone_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCellPhone.KeyPress
         Select Case e.KeyChar
-            Case ChrW(48) To ChrW(57)
-            Case ChrW(8)
+            Case "0"c To "9"c
+            Case ControlChars.Back
             Case Else : e.Handled = True
         End Select
     End Sub
@@ -304,7 +304,6 @@ Public Class Phonebook
         txtCellPhone.ReadOnly = True
         Try
             Dim sFilePath As String = (txtSaveAddress.Text & Me.Phonelist.SelectedItem & ".cpb")
-            pd = New PersonalData
             pd = ProjectSerializer.Deserialize(sFilePath)
             txtFirstName.Text = pd.FirstName
             txtLastName.Text = pd.LastName
@@ -321,7 +320,6 @@ Public Class Phonebook
     Private Sub Phonelist_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Phonelist.SelectedIndexChanged
         Try
             Dim sFilePath As String = (txtSaveAddress.Text & Me.Phonelist.SelectedItem & ".cpb")
-            pd = New PersonalData
             pd = ProjectSerializer.Deserialize(sFilePath)
             txtFirstName.Text = pd.FirstName
             txtLastName.Text = pd.LastName
@@ -336,7 +334,6 @@ Public Class Phonebook
     ''' Exceptions are not caught here, so callers must handle unreadable or missing files.
     ''' </summary>
     Public Sub OpenFromPath(ByVal sFilePath As String)
-        pd = New PersonalData
         pd = ProjectSerializer.Deserialize(sFilePath)
         txtFirstName.Text = pd.FirstName
         txtLastName.Text = pd.LastName
@@ -361,7 +358,7 @@ Public Class Phonebook
         ' Label2 keeps its designer value "2".
         Try
             txtSaveAddress.Text = My.Computer.FileSystem.ReadAllText(stf)
-            Label2.Text = My.Computer.FileSystem.ReadAllText(LBImage)
+            Label2.Text = My.Computer.FileSystem.ReadAllText(themesFile)
         Catch ex As Exception
         End Try
         ' Each argument is opened as a contact file. One that cannot be read is skipped, after the
@@ -378,7 +375,7 @@ Public Class Phonebook
         If txtSaveAddress.Text = "" Then
             Dim thePathWhere As New FolderBrowserDialog
             If thePathWhere.ShowDialog = Windows.Forms.DialogResult.OK Then
-                txtSaveAddress.Text = thePathWhere.SelectedPath.ToString & MFN
+                txtSaveAddress.Text = thePathWhere.SelectedPath & MFN
             End If
             Call CreatSF()
         End If
@@ -421,7 +418,7 @@ Public Class Phonebook
         thePathWhere.ShowNewFolderButton = False
         thePathWhere.Description = "Where Did you Want to save?"
         If thePathWhere.ShowDialog = Windows.Forms.DialogResult.OK Then
-            txtSaveAddress.Text = thePathWhere.SelectedPath.ToString & MFN
+            txtSaveAddress.Text = thePathWhere.SelectedPath & MFN
         End If
         System.IO.Directory.CreateDirectory(txtSaveAddress.Text)
         Call CreatSF()
@@ -629,8 +626,8 @@ Public Class Phonebook
             Phonelist.Items.AddRange(lstFiles.ToArray)
         Else
             For i As Integer = 0 To lstFiles.Count - 1
-                If lstFiles(i).ToString().ToLower.StartsWith(TBSearch.Text.ToLower) Then
-                    Phonelist.Items.Add(lstFiles(i).ToString)
+                If lstFiles(i).ToLower.StartsWith(TBSearch.Text.ToLower) Then
+                    Phonelist.Items.Add(lstFiles(i))
                 End If
             Next
         End If
