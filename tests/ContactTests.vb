@@ -82,7 +82,7 @@ Public Class ContactTests
         Start("1")
         Assert.False(Key(Form.txtCellPhone, "0"c))
         Assert.False(Key(Form.txtCellPhone, "9"c))
-        Assert.False(Key(Form.txtCellPhone, ChrW(8)))
+        Assert.False(Key(Form.txtCellPhone, ControlChars.Back))
         Assert.True(Key(Form.txtCellPhone, "a"c))
     End Sub
 
